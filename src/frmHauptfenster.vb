@@ -19,6 +19,9 @@ Partial Public Class frmHauptfenster
     Dim MidiNotenListe(260, 2)
     Dim PktSpiraleAkt As Integer
 
+    Private Sub cmdZeichnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
     Public Sub New()
         InitializeComponent()
         ' This handler is attached here and not with Handles. Adding Handles too would run every
