@@ -35,10 +35,10 @@ Module Module2
         Dim BackSlashPosition As Integer
         Dim Dateiname As String
 
-        ' With no backslash LastBackSlash stays 0 and the whole path is returned; a trailing
-        ' backslash gives an empty name.
+        ' With no directory separator (a backslash on Windows) LastBackSlash stays 0 and the whole
+        ' path is returned; a trailing separator gives an empty name.
         For i = 1 To Len(DateiPfad) ' Pfadlaenge ermitteln
-            BackSlashPosition = InStr(i, DateiPfad, "\", vbBinaryCompare)
+            BackSlashPosition = InStr(i, DateiPfad, IO.Path.DirectorySeparatorChar, vbBinaryCompare)
             If BackSlashPosition > LastBackSlash Then LastBackSlash = BackSlashPosition
         Next i
 

@@ -191,6 +191,9 @@ Partial Public Class frmHauptfenster
         ' The unsaved flag is then not set.
         On Error GoTo ZelleLeer
         i = dgvSoundTable.CurrentRow.Index
+        ' Under Mono a new row stays the new row, its cells reading empty, while its first value
+        ' is committed; the number written below must then not enter this handler again.
+        If e.ColumnIndex = 0 And dgvSoundTable.Rows(i).IsNewRow Then Exit Sub
 
         If String.IsNullOrEmpty(dgvSoundTable(0, i).Value) Then
             If i >= 1 Then
@@ -380,6 +383,8 @@ ZelleLeer:
         If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         DatenDateiPfadName = SaveFileDialog1.FileName
         TextDateiSchreiben()
+        DatenDateiGespeichert = True
+        cmdSpeichern.Enabled = False
         DateiName = SaveFileDialog1.FileName
         Text = "PaperDataDisc (PDD) Creator " & Application.ProductVersion & " **Freeware** " & _
               Application.CompanyName & "   [" & ExtraktDateiname(SaveFileDialog1.FileName) & "]"
