@@ -19,9 +19,6 @@ Partial Public Class frmHauptfenster
     Dim MidiNotenListe(260, 2)
     Dim PktSpiraleAkt As Integer
 
-    Private Sub cmdZeichnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    End Sub
-
     Public Sub New()
         InitializeComponent()
         ' This handler is attached here and not with Handles. Adding Handles too would run every
@@ -454,6 +451,67 @@ ZelleLeer:
         dgvSoundTable.Height = Me.Height - dgvSoundTable.Top - 39
         pbxDiscErstellung.Height = Me.Height - pbxDiscErstellung.Top - 39
         pbxDiscErstellung.Width = Me.Width - pbxDiscErstellung.Left - 20
+    End Sub
+
+    Private Sub cmdZeichnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Tonschritte As Integer
+        Dim TonschrittNr As Integer
+        Dim iMidi As Integer
+        Dim iReihe As Integer
+        Dim Ton As String
+        Dim Schwaerze As Integer
+        Dim PktEnde As Integer
+        Dim PktMitte As Integer
+        Dim Abstand As Integer
+        Dim PositionPI As Double
+        Dim iPkt As Integer
+        Dim i As Integer
+
+        ' Drawing goes on a fresh copy, so the back image resource stays blank.
+        PicBitmap = New Bitmap(My.Resources.PDDC_backimage)
+        pbxDiscErstellung.Image = PicBitmap
+        PicFrame = Graphics.FromImage(PicBitmap)
+        PktSpiraleBasisrechnung()
+        MusikAnalyse()
+        Tonschritte = TonschrittNrSuchen(txtMinMidiNr.Text, txtMaxMidiNr.Text)
+        txtGanztonSchritte.Text = Tonschritte
+
+        ' The lowest note gets SchwarzTiefTon, the highest SchwarzHochTon, the steps between are
+        ' evenly spaced. A rest is written too, as it then reads 255 (white), not 0 (black).
+        SchwaerzeGradListeLoeschen()
+        TonschrittNr = SchwaerzeGradSchreiben(txtMinMidiNr.Text, SchwarzTiefTon)
+        For iMidi = TonschrittNr + 1 To Math.Min(TonschrittNr + Tonschritte - 1, 260)
+            SchwaerzeGradSchreiben(Val(Mid(MidiNotenListe(iMidi, 0), 6, 3)), _
+            SchwarzTiefTon + (iMidi - TonschrittNr) * (SchwarzHochTon - SchwarzTiefTon) / (Tonschritte - 1))
+        Next
+        SchwaerzeGradSchreiben(255, 255)
+
+        ' Each row is one segment of the band, Single sound length points of the spiral for every
+        ' 125 ms. Its inner edge lies one turn further in, where the spiral has dropped by the
+        ' radius it loses over a full circle of 401 points, so that neighbouring turns touch.
+        Abstand = PktSpirale(1, 4) - PktSpirale(402, 4)
+        PktSpiraleAkt = 1
+        For iReihe = 0 To dgvSoundTable.Rows.Count - 2
+            Ton = dgvSoundTable.Item(1, iReihe).Value
+            PktEnde = PktSpiraleAkt + Val(Mid(Ton, 10, 3)) / 125 * Val(txtEinzelTonLaenge.Text)
+            ' A segment past the spiral's last point is not drawn, nor any row after it.
+            If PktEnde > PktSpirale(0, 0) - 1 Then Exit For
+            PktMitte = (PktSpiraleAkt + PktEnde) \ 2
+            i = 0
+            For Each iPkt In {PktSpiraleAkt, PktMitte, PktEnde}
+                ' Start, middle and end on the spiral, then back along the inner edge.
+                PositionPI = (PktSpirale(iPkt, 0) / 400) * 2 * Math.PI
+                PktPolygon(i) = New Point(PktSpirale(iPkt, 2), PktSpirale(iPkt, 3))
+                PktPolygon(5 - i) = New Point(Math.Cos(PositionPI) * (PktSpirale(iPkt, 4) - Abstand) + PicBitmap.Width / 2, _
+                                              Math.Sin(PositionPI) * (PktSpirale(iPkt, 4) - Abstand) + PicBitmap.Height / 2)
+                i = i + 1
+            Next
+            Schwaerze = SchwaerzeGradLesen(Mid(Ton, 6, 3))
+            PicFrame.FillPolygon(New SolidBrush(Color.FromArgb(Schwaerze, Schwaerze, Schwaerze)), PktPolygon)
+            PicFrame.DrawPolygon(StiftFrame, PktPolygon)
+            PktSpiraleAkt = PktEnde
+        Next
+        pbxDiscErstellung.Image = PicBitmap
     End Sub
 
     Private Sub MusikAnalyse()
