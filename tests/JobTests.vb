@@ -178,4 +178,43 @@ Public Class JobTests
         Fenster.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Create_DrawsEachRowInTheGreyOfItsNote()
+        Dim Fenster = NeuesFenster()
+        For Each Note In {"MIDI_036_125ms", "MIDI_060_250ms", "MIDI_255_125ms", "MIDI_083_125ms"}
+            NoteWaehlen(Fenster, Note)
+        Next
+        Fenster.cmdZeichnen.PerformClick()
+        Assert.Equal({"36", "83", "28"}, {Fenster.txtMinMidiNr.Text, Fenster.txtMaxMidiNr.Text, Fenster.txtGanztonSchritte.Text})
+        Dim Bild As Bitmap = Fenster.pbxDiscErstellung.Image
+        Dim Grau = Grauwerte(Bild)
+        ' MIDI 60 is step 14 of the 28 from MIDI 36 to 83: 30 + 14 * 195 / 27 = 131.
+        Assert.InRange(Grau(131) / Grau(30), 1.9, 2.1)
+        Assert.InRange(Grau(225) / Grau(30), 0.9, 1.1)
+        Assert.Equal({0, 30, 131, 225, 255}, Grau.Keys.OrderBy(Function(k) k))
+        ' The rest is white: black is only the outlines, less than a 125 ms segment's grey.
+        Assert.InRange(Grau(0), 1, Grau(30) \ 2)
+
+        Antworten("Yes")
+        Fenster.cmdLoeschenToene.PerformClick()
+        Fenster.cmdZeichnen.PerformClick()
+        Assert.Equal({255}, Grauwerte(Fenster.pbxDiscErstellung.Image).Keys)
+        Fenster.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PrintNow_RendersThePageWithTheCreatedDisc()
+        Dim Fenster = NeuesFenster()
+        NoteWaehlen(Fenster, "MIDI_048_500ms")
+        Fenster.cmdZeichnen.PerformClick()
+        Dim Vorschau As New Printing.PreviewPrintController()
+        Fenster.PrintDocument1.PrintController = Vorschau
+        Fenster.cmdDruckenSofort.PerformClick()
+        Dim Seiten = Vorschau.GetPreviewPageInfo()
+        Assert.Single(Seiten)
+        Dim Seite As New Bitmap(Seiten(0).Image)
+        Assert.Contains(30, Grauwerte(Seite).Keys)
+        Fenster.Dispose()
+    End Sub
+
 End Class

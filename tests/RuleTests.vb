@@ -41,4 +41,20 @@ Public Class RuleTests
         Fenster.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Create_ClampsTheSettingsAndStopsAtTheSpiralsEnd()
+        Dim Fenster = NeuesFenster()
+        ' Two circles of 50 points per 125 ms hold 801 points: three 500 ms notes and a 375 ms one
+        ' fill 750 of them, the fifth row's 200 do not fit, and the sixth row's 50 would.
+        For Each Note In {"MIDI_036_500ms", "MIDI_036_500ms", "MIDI_036_500ms", "MIDI_036_375ms", "MIDI_083_500ms", "MIDI_060_125ms"}
+            NoteWaehlen(Fenster, Note)
+        Next
+        Fenster.txtKreisAnzahl.Text = "1"
+        Fenster.txtEinzelTonLaenge.Text = "51"
+        Fenster.cmdZeichnen.PerformClick()
+        Assert.Equal({"2", "50"}, {Fenster.txtKreisAnzahl.Text, Fenster.txtEinzelTonLaenge.Text})
+        Assert.Equal({0, 30, 255}, Grauwerte(Fenster.pbxDiscErstellung.Image).Keys.OrderBy(Function(k) k))
+        Fenster.Dispose()
+    End Sub
+
 End Class

@@ -94,4 +94,19 @@ Module TestHelpers
         Return Daten.ToArray().Skip(44).ToArray()
     End Function
 
+    ''' <summary>How many pixels of the image have each grey level (red, green and blue alike).</summary>
+    Function Grauwerte(ByVal Bild As Bitmap) As Dictionary(Of Integer, Integer)
+        Dim Daten = Bild.LockBits(New Rectangle(Point.Empty, Bild.Size), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
+        Dim Bytes(Daten.Stride * Bild.Height - 1) As Byte
+        Runtime.InteropServices.Marshal.Copy(Daten.Scan0, Bytes, 0, Bytes.Length)
+        Bild.UnlockBits(Daten)
+        Dim Anzahl As New Dictionary(Of Integer, Integer)
+        For i = 0 To Bytes.Length - 4 Step 4
+            If Bytes(i) = Bytes(i + 1) AndAlso Bytes(i + 1) = Bytes(i + 2) Then
+                Anzahl(Bytes(i)) = If(Anzahl.ContainsKey(Bytes(i)), Anzahl(Bytes(i)), 0) + 1
+            End If
+        Next
+        Return Anzahl
+    End Function
+
 End Module
