@@ -14,7 +14,6 @@ Public Class JobTests
                 Erwartet.Add("MIDI_" & Nr.ToString("000") & "_" & Laenge & "ms")
             Next
         Next
-        Console.WriteLine(Fenster.Text)
         Assert.Matches("^PaperDataDisc \(PDD\) Creator \d+(\.\d+)+ \*\*Freeware\*\* \S.*   \[file name not defined\]$", Fenster.Text)
         Assert.Equal(Erwartet, Fenster.ST_Note.Items.Cast(Of String)())
         Fenster.Dispose()
