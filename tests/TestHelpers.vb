@@ -42,6 +42,9 @@ Module TestHelpers
         Fenster.dgvSoundTable.CurrentCell.Value = Wert
     End Sub
 
+    ''' <summary>Answers dialogs; new answers replace those left unused.</summary>
+    Dim Uhr As Timer
+
     ''' <summary>
     ''' Answers the next modal dialogs in turn: a full path is entered as a file dialog's file
     ''' name and accepted, any other answer is the text of the button to click. Call it before
@@ -50,7 +53,8 @@ Module TestHelpers
     Function Antworten(ByVal ParamArray Antwort() As String) As List(Of String)
         Dim Offen As New Queue(Of String)(Antwort)
         Dim Meldungen As New List(Of String)
-        Dim Uhr As New Timer With {.Interval = 100}
+        If Uhr IsNot Nothing Then Uhr.Dispose()
+        Uhr = New Timer With {.Interval = 100}
         AddHandler Uhr.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) TypeOf d IsNot PaperDataDiscCreator.frmHauptfenster)
