@@ -67,14 +67,18 @@ Partial Public Class frmHauptfenster
         Dim BildBreiteAusdruck As Integer
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
         BildBreiteAusdruck = 195
-        ' DrawImage needs pbxDiscErstellung.Image to be set.
-        g.DrawImage(Me.pbxDiscErstellung.Image, 0, 0, BildBreiteAusdruck, BildBreiteAusdruck)
-        g.DrawString(Me.Text, New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter), _
-        Brushes.Black, 0, 200)
-        g.DrawString("Number of circles : " & Me.txtKreisAnzahl.Text, New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter), _
-        Brushes.Black, 0, 205)
-        g.DrawString("Single sound length : " & Me.txtEinzelTonLaenge.Text, New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter), _
-        Brushes.Black, 0, 210)
+        ' Before Create, and after Open, there is no image: then only the three lines print.
+        If Me.pbxDiscErstellung.Image IsNot Nothing Then
+            g.DrawImage(Me.pbxDiscErstellung.Image, 0, 0, BildBreiteAusdruck, BildBreiteAusdruck)
+        End If
+        Using Schrift As New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter)
+            g.DrawString(Me.Text, Schrift, _
+            Brushes.Black, 0, 200)
+            g.DrawString("Number of circles : " & Me.txtKreisAnzahl.Text, Schrift, _
+            Brushes.Black, 0, 205)
+            g.DrawString("Single sound length : " & Me.txtEinzelTonLaenge.Text, Schrift, _
+            Brushes.Black, 0, 210)
+        End Using
     End Sub
 
     Private Sub cmdSeitenansicht_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSeitenansicht.Click

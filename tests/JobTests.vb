@@ -207,10 +207,13 @@ Public Class JobTests
     <Fact>
     Public Sub PrintNow_RendersThePageWithTheCreatedDisc()
         Dim Fenster = NeuesFenster()
-        NoteWaehlen(Fenster, "MIDI_048_500ms")
-        Fenster.cmdZeichnen.PerformClick()
         Dim Vorschau As New Printing.PreviewPrintController()
         Fenster.PrintDocument1.PrintController = Vorschau
+        ' Before Create there is no disc: the page holds the text lines alone.
+        Fenster.cmdDruckenSofort.PerformClick()
+        Assert.Single(Vorschau.GetPreviewPageInfo())
+        NoteWaehlen(Fenster, "MIDI_048_500ms")
+        Fenster.cmdZeichnen.PerformClick()
         Fenster.cmdDruckenSofort.PerformClick()
         Dim Seiten = Vorschau.GetPreviewPageInfo()
         Assert.Single(Seiten)
