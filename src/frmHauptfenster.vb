@@ -299,7 +299,7 @@ ZelleLeer:
     End Sub
 
 
-    Private Sub TextDateiAuslesen()
+    Private Function TextDateiAuslesen() As Boolean
         Dim i As String
         Dim strTon As String
         Dim strMSClinie As String
@@ -312,11 +312,11 @@ ZelleLeer:
                 ' The first two lines must match exactly. Otherwise the table stays unchanged.
                 If strTon <> "PaperDataDisc Creator file, don't change by hand" Then
                     i = MsgBox("No PaperDataDisc Creator file, or damaged structure !", MsgBoxStyle.Critical)
-                    Exit Sub
+                    Exit Function
                 End If
                 If strMSClinie <> "file format version 1" Then
                     i = MsgBox("Not able to read " & strMSClinie & " !", MsgBoxStyle.Critical)
-                    Exit Sub
+                    Exit Function
                 End If
                 dgvSoundTable.Rows.Clear()
                 pbxDiscErstellung.Image = Nothing
@@ -338,12 +338,15 @@ ZelleLeer:
                     End If
                 Loop Until strMSClinie Is Nothing
             End Using
+            TextDateiAuslesen = True
         Catch ex As Exception
+            i = MsgBox("Not able to read " & DatenDateiPfadName & " : " & ex.Message, MsgBoxStyle.Critical)
         End Try
-    End Sub
+    End Function
 
     Private Sub cmdOeffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOeffnen.Click
         Dim AlterDateiName As String
+        Dim AlterPfadName As String
         Dim Antwort As String
 
         Antwort = 0
@@ -368,8 +371,15 @@ ZelleLeer:
         ' A cancelled dialog leaves FileName unchanged, and this check detects that. Picking the
         ' same file again is ignored as well.
         If OpenFileDialog1.FileName = AlterDateiName Then Exit Sub
+        AlterPfadName = DatenDateiPfadName
         DatenDateiPfadName = OpenFileDialog1.FileName
-        TextDateiAuslesen()
+        ' A file that is refused or cannot be read does not become the current file: its path and
+        ' the title stay, and it may be picked again.
+        If Not TextDateiAuslesen() Then
+            DatenDateiPfadName = AlterPfadName
+            OpenFileDialog1.FileName = AlterDateiName
+            Exit Sub
+        End If
         ' Filling the text boxes while reading fires TextChanged, which marks the data unsaved.
         ' This reset must come after TextDateiAuslesen.
         DatenDateiGespeichert = True

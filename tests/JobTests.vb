@@ -144,7 +144,13 @@ Public Class JobTests
         Assert.Equal({"Current data change is not saved!" & vbCrLf & vbCrLf & "Do you want to save it before?",
                       "No PaperDataDisc Creator file, or damaged structure !"}, Meldungen)
         Assert.Equal({"1 MIDI_040_125ms"}, Zeilen(Fenster))
-        Antworten(Datei)
+        ' The refused file does not become the current one, the change stays unsaved, and the
+        ' file can be picked again.
+        Assert.EndsWith("   [file name not defined]", Fenster.Text)
+        Meldungen = Antworten("No", Fremd, "OK")
+        Fenster.cmdOeffnen.PerformClick()
+        Assert.Equal(2, Meldungen.Count)
+        Antworten("No", Datei)
         Fenster.cmdOeffnen.PerformClick()
         Assert.Equal({"1 MIDI_060_250ms", "2 MIDI_255_125ms", "3 MIDI_083_125ms"}, Zeilen(Fenster))
         Assert.EndsWith("   [pddc-song.PDD]", Fenster.Text)

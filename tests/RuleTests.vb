@@ -32,6 +32,12 @@ Public Class RuleTests
         Fenster.cmdOeffnen.PerformClick()
         Assert.Equal({"Not able to read file format version 2 !"}, Meldungen)
         Assert.Equal("", Fenster.txtKreisAnzahl.Text)
+        ' A file that another program holds cannot be read: that is said, not passed over.
+        Using Gesperrt As New FileStream(Ungerade, FileMode.Open, FileAccess.Read, FileShare.None)
+            Meldungen = Antworten(Ungerade, "OK")
+            Fenster.cmdOeffnen.PerformClick()
+        End Using
+        Assert.StartsWith("Not able to read " & Ungerade, Meldungen.Single())
         Antworten(Ungerade)
         Fenster.cmdOeffnen.PerformClick()
         Assert.Equal({"20", "5"}, {Fenster.txtKreisAnzahl.Text, Fenster.txtEinzelTonLaenge.Text})
