@@ -11,8 +11,8 @@ Module Module2
 
         'Param1: Zahl, die Null gefüllt werden soll - Param2: Gewünschte Gesamtstellenanzahl - Ausgabe: aufgefüllte Zahl
         If Not IsNumeric(Eingangszahl) Then Eingangszahl = 0 ' Wenn keine Zahl angegeben, dann z.B. 0 setzen
-        ' Str puts a space before non-negative numbers, hence minus 1: Str(42) is " 42", length 3,
-        ' so 2 digits.
+        ' Str puts a space before non-negative numbers and the sign before negative ones, hence
+        ' minus 1: Str(42) is " 42", length 3, so 2 digits. A sign takes the place of one zero.
         Dim Stellen As Int32 = Len(Str(Eingangszahl)) - 1 ' minus 1, da sonst mit Leerstelle gerechnet wird. wird Abgezogen
         NullFuellen = ""
         ' For 42 with 5 places this adds three zeros, giving 00042; longer numbers get no zeros
@@ -20,7 +20,7 @@ Module Module2
         For i = 1 To (StellenAnzahl - Stellen) ' Anzahl der Stellen ergänzen
             NullFuellen = NullFuellen & "0"
         Next i
-        NullFuellen = NullFuellen & Eingangszahl
+        If Eingangszahl < 0 Then NullFuellen = "-" & Mid(NullFuellen, 2) & -Eingangszahl Else NullFuellen = NullFuellen & Eingangszahl
 
         Return NullFuellen
 

@@ -257,7 +257,7 @@ ZelleLeer:
             ' Str puts a leading space before positive numbers, and the next line strips it. For
             ' example, "000000000300" becomes " 300", then "300".
             Abspiellaenge = Str(Val(Abspiellaenge))
-            Abspiellaenge = Microsoft.VisualBasic.Right(Abspiellaenge, Len(Abspiellaenge) - 1)
+            Abspiellaenge = LTrim(Abspiellaenge)
             ' The note is taken as the last 14 characters, so note names must be 14 characters
             ' long.
             Ton = Microsoft.VisualBasic.Right(Zelle, 14)
