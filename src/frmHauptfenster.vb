@@ -450,7 +450,9 @@ ZelleLeer:
         Dim i As Integer, ReihenIndex As Integer
 
         ZElleSpielen = dgvSoundTable.Rows.Count
-        ' Playback starts at the current row and runs to the last entry.
+        ' Playback starts at the current row and runs to the last entry. Before the table has a
+        ' current row nothing plays.
+        If dgvSoundTable.CurrentRow Is Nothing Then Exit Sub
         ReihenIndex = dgvSoundTable.CurrentRow.Index
         For i = ReihenIndex To ZElleSpielen - 2
             dgvSoundTable.ClearSelection()

@@ -87,7 +87,11 @@ Public Class JobTests
 
     <Fact>
     Public Sub PlayPartial_PlaysFromTheCurrentRowToTheEnd()
-        Dim Fenster = DreiToene()
+        Dim Fenster = NeuesFenster()
+        ' A new window's table has no current row yet: nothing plays.
+        Assert.Empty(Aufnahmen(Sub() Fenster.cmdAbspielenTeil.PerformClick()))
+        Fenster.Dispose()
+        Fenster = DreiToene()
         Fenster.dgvSoundTable.CurrentCell = Fenster.dgvSoundTable(0, 1)
         Dim Reihen = Hervorhebungen(Fenster)
         Assert.Equal({Klang("MIDI_255_125ms"), Klang("MIDI_083_125ms")}, Aufnahmen(Sub() Fenster.cmdAbspielenTeil.PerformClick()))
