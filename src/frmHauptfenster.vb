@@ -523,7 +523,9 @@ ZelleLeer:
                 i = i + 1
             Next
             Schwaerze = SchwaerzeGradLesen(Mid(Ton, 6, 3))
-            PicFrame.FillPolygon(New SolidBrush(Color.FromArgb(Schwaerze, Schwaerze, Schwaerze)), PktPolygon)
+            Using Pinsel As New SolidBrush(Color.FromArgb(Schwaerze, Schwaerze, Schwaerze))
+                PicFrame.FillPolygon(Pinsel, PktPolygon)
+            End Using
             PicFrame.DrawPolygon(StiftFrame, PktPolygon)
             PktSpiraleAkt = PktEnde
         Next
