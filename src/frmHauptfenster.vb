@@ -187,7 +187,7 @@ Partial Public Class frmHauptfenster
     Private Sub dgvSoundTable_CellValueChanged(ByVal sender As Object, _
                ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
                Handles dgvSoundTable.CellValueChanged
-        Dim i As VariantType
+        Dim i As Integer
         ' Any error, such as no current row or a non-numeric previous number, jumps to the end.
         ' The unsaved flag is then not set.
         On Error GoTo ZelleLeer
@@ -433,10 +433,10 @@ ZelleLeer:
     End Sub
 
     Private Sub cmdAbspielenAlles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAbspielenAlles.Click
-        Dim ZElleSpielen As String
+        Dim AnzahlTonschritte As Integer
         Dim i As Integer
-        ZElleSpielen = dgvSoundTable.Rows.Count
-        For i = 0 To ZElleSpielen - 2
+        AnzahlTonschritte = dgvSoundTable.Rows.Count
+        For i = 0 To AnzahlTonschritte - 2
             dgvSoundTable.ClearSelection()
             ' Refresh shows the highlight before playback blocks the thread.
             dgvSoundTable.Rows(i).Selected = True
@@ -446,15 +446,15 @@ ZelleLeer:
     End Sub
 
     Private Sub cmdAbspielenTeil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAbspielenTeil.Click
-        Dim ZElleSpielen As String
+        Dim AnzahlTonschritte As Integer
         Dim i As Integer, ReihenIndex As Integer
 
-        ZElleSpielen = dgvSoundTable.Rows.Count
+        AnzahlTonschritte = dgvSoundTable.Rows.Count
         ' Playback starts at the current row and runs to the last entry. Before the table has a
         ' current row nothing plays.
         If dgvSoundTable.CurrentRow Is Nothing Then Exit Sub
         ReihenIndex = dgvSoundTable.CurrentRow.Index
-        For i = ReihenIndex To ZElleSpielen - 2
+        For i = ReihenIndex To AnzahlTonschritte - 2
             dgvSoundTable.ClearSelection()
             dgvSoundTable.Rows(i).Selected = True
             dgvSoundTable.Refresh()
@@ -536,7 +536,7 @@ ZelleLeer:
         Dim MidiNr As Integer
         Dim MidiNrMin As Integer = 255
         Dim MidiNrMax As Integer = 0
-        Dim Maxi As String
+        Dim Maxi As Integer
         Dim iReihe As Integer
 
         Maxi = dgvSoundTable.Rows.Count
