@@ -300,7 +300,6 @@ ZelleLeer:
 
 
     Private Function TextDateiAuslesen() As Boolean
-        Dim i As String
         Dim strTon As String
         Dim strMSClinie As String
         Dim intTon As Integer = 1
@@ -311,11 +310,11 @@ ZelleLeer:
                 strMSClinie = sr.ReadLine()
                 ' The first two lines must match exactly. Otherwise the table stays unchanged.
                 If strTon <> "PaperDataDisc Creator file, don't change by hand" Then
-                    i = MsgBox("No PaperDataDisc Creator file, or damaged structure !", MsgBoxStyle.Critical)
+                    MsgBox("No PaperDataDisc Creator file, or damaged structure !", MsgBoxStyle.Critical)
                     Exit Function
                 End If
                 If strMSClinie <> "file format version 1" Then
-                    i = MsgBox("Not able to read " & strMSClinie & " !", MsgBoxStyle.Critical)
+                    MsgBox("Not able to read " & strMSClinie & " !", MsgBoxStyle.Critical)
                     Exit Function
                 End If
                 dgvSoundTable.Rows.Clear()
@@ -340,7 +339,7 @@ ZelleLeer:
             End Using
             TextDateiAuslesen = True
         Catch ex As Exception
-            i = MsgBox("Not able to read " & DatenDateiPfadName & " : " & ex.Message, MsgBoxStyle.Critical)
+            MsgBox("Not able to read " & DatenDateiPfadName & " : " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Function
 
@@ -389,14 +388,11 @@ ZelleLeer:
     End Sub
 
     Private Sub cmdSpeichernUnter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSpeichernUnter.Click
-        Dim DateiName As String
-
         If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         DatenDateiPfadName = SaveFileDialog1.FileName
         TextDateiSchreiben()
         DatenDateiGespeichert = True
         cmdSpeichern.Enabled = False
-        DateiName = SaveFileDialog1.FileName
         Text = "PaperDataDisc (PDD) Creator " & Application.ProductVersion & " **Freeware** " & _
               Application.CompanyName & "   [" & ExtraktDateiname(SaveFileDialog1.FileName) & "]"
     End Sub
