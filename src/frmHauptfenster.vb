@@ -300,42 +300,42 @@ ZelleLeer:
 
 
     Private Function TextDateiAuslesen() As Boolean
-        Dim strTon As String
-        Dim strMSClinie As String
+        Dim strErsteZeile As String
+        Dim strZweiteZeile As String
         Dim intTon As Integer = 1
         Try
             ' Diese Zeile öffnet die Text-Datei.
             Using sr As New System.IO.StreamReader(DatenDateiPfadName)
-                strTon = sr.ReadLine()
-                strMSClinie = sr.ReadLine()
+                strErsteZeile = sr.ReadLine()
+                strZweiteZeile = sr.ReadLine()
                 ' The first two lines must match exactly. Otherwise the table stays unchanged.
-                If strTon <> "PaperDataDisc Creator file, don't change by hand" Then
+                If strErsteZeile <> "PaperDataDisc Creator file, don't change by hand" Then
                     MsgBox("No PaperDataDisc Creator file, or damaged structure !", MsgBoxStyle.Critical)
                     Exit Function
                 End If
-                If strMSClinie <> "file format version 1" Then
-                    MsgBox("Not able to read " & strMSClinie & " !", MsgBoxStyle.Critical)
+                If strZweiteZeile <> "file format version 1" Then
+                    MsgBox("Not able to read " & strZweiteZeile & " !", MsgBoxStyle.Critical)
                     Exit Function
                 End If
                 dgvSoundTable.Rows.Clear()
                 pbxDiscErstellung.Image = Nothing
 
-                strTon = sr.ReadLine()
-                strMSClinie = sr.ReadLine()
-                txtKreisAnzahl.Text = strTon
-                txtEinzelTonLaenge.Text = strMSClinie
+                strErsteZeile = sr.ReadLine()
+                strZweiteZeile = sr.ReadLine()
+                txtKreisAnzahl.Text = strErsteZeile
+                txtEinzelTonLaenge.Text = strZweiteZeile
                 ' Diese Loop wird ausgeführt, bis das Ende der Datei erreicht ist.
                 Do
-                    strTon = sr.ReadLine()
-                    strMSClinie = sr.ReadLine()
+                    strErsteZeile = sr.ReadLine()
+                    strZweiteZeile = sr.ReadLine()
                     ' An odd trailing number line still adds a row with an empty note. Reading
                     ' stops at the first missing note line.
-                    If (strTon IsNot Nothing) Or (strMSClinie IsNot Nothing) Then
-                        dgvSoundTable.Rows.Add(strTon)
-                        dgvSoundTable.Rows(intTon - 1).Cells(1).Value = strMSClinie
+                    If (strErsteZeile IsNot Nothing) Or (strZweiteZeile IsNot Nothing) Then
+                        dgvSoundTable.Rows.Add(strErsteZeile)
+                        dgvSoundTable.Rows(intTon - 1).Cells(1).Value = strZweiteZeile
                         intTon = intTon + 1
                     End If
-                Loop Until strMSClinie Is Nothing
+                Loop Until strZweiteZeile Is Nothing
             End Using
             TextDateiAuslesen = True
         Catch ex As Exception
