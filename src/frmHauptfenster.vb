@@ -518,7 +518,7 @@ ZelleLeer:
                                               Math.Sin(PositionPI) * (PktSpirale(iPkt, 4) - Abstand) + PicBitmap.Height / 2)
                 i = i + 1
             Next
-            Schwaerze = SchwaerzeGradLesen(Mid(Ton, 6, 3))
+            Schwaerze = SchwaerzeGradLesen(Val(Mid(Ton, 6, 3)))
             Using Pinsel As New SolidBrush(Color.FromArgb(Schwaerze, Schwaerze, Schwaerze))
                 PicFrame.FillPolygon(Pinsel, PktPolygon)
             End Using

@@ -211,6 +211,16 @@ Public Class JobTests
         Fenster.cmdLoeschenToene.PerformClick()
         Fenster.cmdZeichnen.PerformClick()
         Assert.Equal({255}, Grauwerte(Fenster.pbxDiscErstellung.Image).Keys)
+
+        ' A row with a number and no note reads as note 0, as in the three boxes; the rows with a
+        ' note are still drawn, here one 125 ms segment.
+        NoteWaehlen(Fenster, "MIDI_036_125ms")
+        NoteWaehlen(Fenster, "MIDI_048_125ms")
+        Eintragen(Fenster, 1, 1, Nothing)
+        Fenster.cmdZeichnen.PerformClick()
+        Assert.Equal({"0", "36", "1"}, {Fenster.txtMinMidiNr.Text, Fenster.txtMaxMidiNr.Text, Fenster.txtGanztonSchritte.Text})
+        Assert.True(Fenster.Visible)
+        Assert.InRange(Grauwerte(Fenster.pbxDiscErstellung.Image).Where(Function(g) g.Key <> 255).Sum(Function(g) g.Value), Grau(30), 2 * Grau(30))
         Fenster.Dispose()
     End Sub
 
